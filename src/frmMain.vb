@@ -222,23 +222,23 @@ ExitSub:
         pBar1.Value = 1
 
     End Sub
-    Private WithEvents F2 As frmValidatePassword
+    Private WithEvents ValidatePasswordForm As frmValidatePassword
     Private Sub btnVerifyPassword_Click(sender As Object, e As EventArgs) Handles btnVerifyPassword.Click
 
         ' This keeps a single window. An open one is restored and brought forward. Closing a
         ' window opened with Show disposes it, so a disposed one is replaced with a new one. The
         ' Help, Requirements and About menus work the same way.
-        If Not IsNothing(F2) Then
-            If Not F2.IsDisposed Then
-                F2.WindowState = FormWindowState.Normal
-                F2.BringToFront()
+        If Not IsNothing(ValidatePasswordForm) Then
+            If Not ValidatePasswordForm.IsDisposed Then
+                ValidatePasswordForm.WindowState = FormWindowState.Normal
+                ValidatePasswordForm.BringToFront()
             Else
-                F2 = New frmValidatePassword()
-                F2.Show()
+                ValidatePasswordForm = New frmValidatePassword()
+                ValidatePasswordForm.Show()
             End If
         Else
-            F2 = New frmValidatePassword()
-            F2.Show()
+            ValidatePasswordForm = New frmValidatePassword()
+            ValidatePasswordForm.Show()
 
         End If
 
