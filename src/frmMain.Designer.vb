@@ -40,7 +40,7 @@ Partial Class frmMain
         Me.RequirementsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.llbl01 = New System.Windows.Forms.LinkLabel()
+        Me.llblSite = New System.Windows.Forms.LinkLabel()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -241,21 +241,21 @@ Partial Class frmMain
         Me.MenuStrip1.TabIndex = 19
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'llbl01
+        'llblSite
         '
-        Me.llbl01.ActiveLinkColor = System.Drawing.Color.MidnightBlue
-        Me.llbl01.AutoSize = True
-        Me.llbl01.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.llbl01.DisabledLinkColor = System.Drawing.Color.Transparent
-        Me.llbl01.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.llbl01.LinkColor = System.Drawing.Color.MidnightBlue
-        Me.llbl01.Location = New System.Drawing.Point(74, 5)
-        Me.llbl01.Name = "llbl01"
-        Me.llbl01.Size = New System.Drawing.Size(139, 13)
-        Me.llbl01.TabIndex = 20
-        Me.llbl01.TabStop = True
-        Me.llbl01.Text = "www.priderex.com"
-        Me.llbl01.VisitedLinkColor = System.Drawing.Color.MidnightBlue
+        Me.llblSite.ActiveLinkColor = System.Drawing.Color.MidnightBlue
+        Me.llblSite.AutoSize = True
+        Me.llblSite.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.llblSite.DisabledLinkColor = System.Drawing.Color.Transparent
+        Me.llblSite.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.llblSite.LinkColor = System.Drawing.Color.MidnightBlue
+        Me.llblSite.Location = New System.Drawing.Point(74, 5)
+        Me.llblSite.Name = "llblSite"
+        Me.llblSite.Size = New System.Drawing.Size(139, 13)
+        Me.llblSite.TabIndex = 20
+        Me.llblSite.TabStop = True
+        Me.llblSite.Text = "www.priderex.com"
+        Me.llblSite.VisitedLinkColor = System.Drawing.Color.MidnightBlue
         '
         'frmMain
         '
@@ -263,7 +263,7 @@ Partial Class frmMain
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(291, 263)
-        Me.Controls.Add(Me.llbl01)
+        Me.Controls.Add(Me.llblSite)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.btnVerifyPassword)
         Me.Controls.Add(Me.lblConfirmNewPassword)
@@ -313,5 +313,5 @@ Partial Class frmMain
     Friend WithEvents RequirementsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents llbl01 As System.Windows.Forms.LinkLabel
+    Friend WithEvents llblSite As System.Windows.Forms.LinkLabel
 End Class

@@ -243,7 +243,7 @@ ExitSub:
         End If
 
     End Sub
-    Private Sub llbl01_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llbl01.LinkClicked
+    Private Sub llblSite_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblSite.LinkClicked
         Try
             ' Process.Start can throw, for example when no program is registered for web links.
             ' Any such error is shown as a message instead of escaping the click handler.
@@ -256,7 +256,7 @@ ExitSub:
     Public Sub VisitLink()
         ' Change the color of the link text by setting LinkVisited
         ' to True.
-        llbl01.LinkVisited = True
+        llblSite.LinkVisited = True
         System.Diagnostics.Process.Start("http://www.priderex.com")
     End Sub
 

@@ -121,9 +121,9 @@ Public Class FormTests
     Public Sub LinkFailureShowsTheCodesOwnMessage()
         Dim f = ShownMain()
         Dim click As Action = Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance) _
-            .Invoke(f.llbl01, {New LinkLabelLinkClickedEventArgs(f.llbl01.Links(0))})
+            .Invoke(f.llblSite, {New LinkLabelLinkClickedEventArgs(f.llblSite.Links(0))})
         Assert.Equal({""}, Dialogs(click))
-        Assert.True(f.llbl01.LinkVisited)
+        Assert.True(f.llblSite.LinkVisited)
     End Sub
 
     <Fact>
