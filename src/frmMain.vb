@@ -129,12 +129,8 @@ Public Class frmMain
         End If
         pBar1.PerformStep()
 
-        Dim PasswordToCheck As String
-
         ' The mismatch check above guarantees this is the same text as txtNewPassword.
         NewPassword = ConfirmPassword
-
-        PasswordToCheck = ConfirmPassword
         Dim minLength As Integer = 8
         Dim numUpper As Integer = 1
         Dim numLower As Integer = 1
@@ -144,7 +140,7 @@ Public Class frmMain
         ' These arguments override the defaults of 2 per class. For example, "Passw0rd!" has 1
         ' upper, 6 lower, 1 digit and 1 special character in 9 characters, so it passes here but
         ' would fail with the defaults.
-        If ((ValidatePassword(PasswordToCheck, minLength, numUpper, numLower, numNumbers, numSpecial)) = False) Then
+        If ((ValidatePassword(NewPassword, minLength, numUpper, numLower, numNumbers, numSpecial)) = False) Then
             MessageBox.Show("Pasword does not meet complexity requirements", "Password Test Failed!")
             GoTo ExitSub
 

@@ -14,9 +14,7 @@ Public Class frmValidatePassword
             Dim numNumbers As Integer = 1
             Dim numSpecial As Integer = 1
 
-            Dim newPassword As String = txtValidatePassword.Text
-            Dim pwd As String = newPassword
-            Dim passstrong As Boolean = ValidatePassword(pwd, minLength, numUpper, numLower, numNumbers, numSpecial)
+            Dim passstrong As Boolean = ValidatePassword(txtValidatePassword.Text, minLength, numUpper, numLower, numNumbers, numSpecial)
             If passstrong Then
                 MessageBox.Show("Password Strength is good.", "Test Succeeded!")
             Else
